@@ -29,8 +29,8 @@ Partial Class FenviNix
         'Punkt
         '
         Me.Punkt.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Punkt.DataSource = Me.Klimatic
-        Me.Punkt.DisplayMember = "regions.Relation1.Punkt"
+        Me.Punkt.DataSource = Me.DKlimat
+        Me.Punkt.DisplayMember = "Punkt"
         Me.Punkt.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Punkt.FormattingEnabled = True
         Me.Punkt.Location = New System.Drawing.Point(104, 45)
@@ -42,8 +42,9 @@ Partial Class FenviNix
         'Oblast
         '
         Me.Oblast.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.Oblast.DataSource = Me.Klimatic
-        Me.Oblast.DisplayMember = "regions.Region"
+        Me.Oblast.DataSource = Me.Dregions
+        Me.Oblast.DisplayMember = "Region"
+        Me.Oblast.ValueMember = "index"
         Me.Oblast.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.Oblast.FormattingEnabled = True
         Me.Oblast.Location = New System.Drawing.Point(104, 19)
@@ -810,7 +811,7 @@ Partial Class FenviNix
         'KTTIs
         '
         Me.KTTIs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.KTTIs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Klimatic, "Naznachenie.KK2.TeploprovB", True))
+        Me.KTTIs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewKK2, "TeploprovB", True))
         Me.KTTIs.Location = New System.Drawing.Point(397, 70)
         Me.KTTIs.Name = "KTTIs"
         Me.KTTIs.ReadOnly = True
@@ -822,8 +823,8 @@ Partial Class FenviNix
         'ComboTIs
         '
         Me.ComboTIs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ComboTIs.DataSource = Me.Klimatic
-        Me.ComboTIs.DisplayMember = "Naznachenie.KK2.Nazvanie"
+        Me.ComboTIs.DataSource = Me.ViewKK2
+        Me.ComboTIs.DisplayMember = "Nazvanie"
         Me.ComboTIs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboTIs.DropDownWidth = 300
         Me.ComboTIs.FormattingEnabled = True
@@ -994,7 +995,7 @@ Partial Class FenviNix
         'KTVOs
         '
         Me.KTVOs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.KTVOs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Klimatic, "Naznachenie.KK4.TeploprovB", True))
+        Me.KTVOs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewKK4, "TeploprovB", True))
         Me.KTVOs.Location = New System.Drawing.Point(397, 121)
         Me.KTVOs.Name = "KTVOs"
         Me.KTVOs.ReadOnly = True
@@ -1006,7 +1007,7 @@ Partial Class FenviNix
         'KTNKs
         '
         Me.KTNKs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.KTNKs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Klimatic, "Naznachenie.KK3.TeploprovB", True))
+        Me.KTNKs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewKK3, "TeploprovB", True))
         Me.KTNKs.Location = New System.Drawing.Point(397, 97)
         Me.KTNKs.Name = "KTNKs"
         Me.KTNKs.ReadOnly = True
@@ -1018,7 +1019,7 @@ Partial Class FenviNix
         'KTNOs
         '
         Me.KTNOs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.KTNOs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Klimatic, "Naznachenie.KK1.TeploprovB", True))
+        Me.KTNOs.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ViewKK1, "TeploprovB", True))
         Me.KTNOs.Location = New System.Drawing.Point(397, 43)
         Me.KTNOs.Name = "KTNOs"
         Me.KTNOs.ReadOnly = True
@@ -1094,8 +1095,8 @@ Partial Class FenviNix
         'ComboVOs
         '
         Me.ComboVOs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ComboVOs.DataSource = Me.Klimatic
-        Me.ComboVOs.DisplayMember = "Naznachenie.KK4.Nazvanie"
+        Me.ComboVOs.DataSource = Me.ViewKK4
+        Me.ComboVOs.DisplayMember = "Nazvanie"
         Me.ComboVOs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboVOs.DropDownWidth = 300
         Me.ComboVOs.FormattingEnabled = True
@@ -1108,8 +1109,8 @@ Partial Class FenviNix
         'ComboNKs
         '
         Me.ComboNKs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ComboNKs.DataSource = Me.Klimatic
-        Me.ComboNKs.DisplayMember = "Naznachenie.KK3.Nazvanie"
+        Me.ComboNKs.DataSource = Me.ViewKK3
+        Me.ComboNKs.DisplayMember = "Nazvanie"
         Me.ComboNKs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboNKs.DropDownWidth = 300
         Me.ComboNKs.FormattingEnabled = True

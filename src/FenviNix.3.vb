@@ -15,8 +15,8 @@ Partial Public Class FenviNix
         'ComboNOs
         '
         Me.ComboNOs.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ComboNOs.DataSource = Me.Klimatic
-        Me.ComboNOs.DisplayMember = "Naznachenie.KK1.Nazvanie"
+        Me.ComboNOs.DataSource = Me.ViewKK1
+        Me.ComboNOs.DisplayMember = "Nazvanie"
         Me.ComboNOs.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboNOs.DropDownWidth = 300
         Me.ComboNOs.FormattingEnabled = True
@@ -774,8 +774,8 @@ Partial Public Class FenviNix
         'ComboVodZdan
         '
         Me.ComboVodZdan.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.ComboVodZdan.DataSource = Me.Klimatic
-        Me.ComboVodZdan.DisplayMember = "Voda.Vodopotrebiteli"
+        Me.ComboVodZdan.DataSource = Me.DVoda
+        Me.ComboVodZdan.DisplayMember = "Vodopotrebiteli"
         Me.ComboVodZdan.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ComboVodZdan.DropDownWidth = 500
         Me.ComboVodZdan.FormattingEnabled = True
@@ -784,7 +784,7 @@ Partial Public Class FenviNix
         Me.ComboVodZdan.Size = New System.Drawing.Size(214, 21)
         Me.ComboVodZdan.TabIndex = 100
         Me.ComboVodZdan.Tag = "2"
-        Me.ComboVodZdan.ValueMember = "Voda.index"
+        Me.ComboVodZdan.ValueMember = "index"
         '
         'Label79
         '
@@ -973,7 +973,7 @@ Partial Public Class FenviNix
         '
         Me.TextPotreb.BackColor = System.Drawing.Color.White
         Me.TextPotreb.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.TextPotreb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Klimatic, "Voda.Izmeritel", True))
+        Me.TextPotreb.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DVoda, "Izmeritel", True))
         Me.TextPotreb.Font = New System.Drawing.Font("Microsoft Sans Serif", 6.75!, System.Drawing.FontStyle.Underline, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
         Me.TextPotreb.ForeColor = System.Drawing.Color.Black
         Me.TextPotreb.Location = New System.Drawing.Point(117, 47)

@@ -1,9 +1,9 @@
 Partial Class FenviNix
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents OutTxt2 As Fenvinix.OutTxt
-    Friend WithEvents Ploshad As Fenvinix.InTxt
-    Friend WithEvents OutTxt1 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt2 As Global.Fenvinix.OutTxt
+    Friend WithEvents Ploshad As Global.Fenvinix.InTxt
+    Friend WithEvents OutTxt1 As Global.Fenvinix.OutTxt
     Public WithEvents Obshie As System.Windows.Forms.Panel
     Friend WithEvents Parame As System.Windows.Forms.Panel
     Friend WithEvents Label2 As System.Windows.Forms.Label
@@ -11,17 +11,17 @@ Partial Class FenviNix
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents Visota As Fenvinix.InTxt
+    Friend WithEvents Visota As Global.Fenvinix.InTxt
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents PloshOkon As Fenvinix.InTxt
-    Friend WithEvents DlinNarSteny As Fenvinix.InTxt
+    Friend WithEvents PloshOkon As Global.Fenvinix.InTxt
+    Friend WithEvents DlinNarSteny As Global.Fenvinix.InTxt
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Label11 As System.Windows.Forms.Label
-    Friend WithEvents VnutrTemp As Fenvinix.InTxt
+    Friend WithEvents VnutrTemp As Global.Fenvinix.InTxt
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents ZhilPlosh As Fenvinix.InTxt
+    Friend WithEvents ZhilPlosh As Global.Fenvinix.InTxt
     Friend WithEvents Oblast As System.Windows.Forms.ComboBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents Punkt As System.Windows.Forms.ComboBox
@@ -63,15 +63,15 @@ Partial Class FenviNix
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label24 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt4 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt3 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt5 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt9 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt8 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt7 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt6 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt4 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt3 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt5 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt9 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt8 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt7 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt6 As Global.Fenvinix.OutTxt
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt10 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt10 As Global.Fenvinix.OutTxt
     Friend WithEvents Otoplen As System.Windows.Forms.Panel
     Friend WithEvents Label25 As System.Windows.Forms.Label
     Friend WithEvents Label32 As System.Windows.Forms.Label

@@ -44,6 +44,11 @@ Partial Public Class FenviNix
         DMaterials.ReadXml(mepath & "\XML\mat.xml")
         DNaznachenie.ReadXml(mepath & "\XML\naz.xml")
         DVoda.ReadXml(mepath & "\XML\vod.xml")
+        ' Each material combo lists the group that the Naznachenie row names for its layer.
+        ViewKK1.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K1")
+        ViewKK2.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K2")
+        ViewKK3.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K3")
+        ViewKK4.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K4")
         ChStena.Checked = True
         ChOkDv.Checked = True
         ChPolPdvl.Checked = True
@@ -87,6 +92,20 @@ Partial Public Class FenviNix
         Spravka.Visible = False
         Novosti.Visible = False
         Licenze.Visible = False
+    End Sub
+    Private Sub basestart()
+        W_Button1.Text = "Новости"
+        W_Button2.Text = Label2.Text
+        W_Button3.Text = Label25.Text
+        W_Button4.Text = Label53.Text
+        W_Button5.Text = Label74.Text
+        W_Button6.Text = Label71.Text
+        W_Button7.Text = "Справка"
+        W_SmallBut1.Text = "Выход"
+        ComboTI.SelectedIndex = 0
+        ComboTrub.SelectedIndex = 0
+        ComboTrubVoda.SelectedIndex = 0
+        ComboKMSVoda.SelectedIndex = 0
     End Sub
     Private Sub VisiblChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles Parame.VisibleChanged, Otoplen.VisibleChanged, Teploizol.VisibleChanged, Vodoprovod.VisibleChanged, Gazosnabjenie.VisibleChanged
         ' Showing any of the five section panels also shows Obshie. hideall hides Obshie along

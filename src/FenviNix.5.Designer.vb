@@ -2,41 +2,41 @@ Partial Class FenviNix
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label33 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt16 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt15 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt11 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt12 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt13 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt14 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt16 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt15 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt11 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt12 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt13 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt14 As Global.Fenvinix.OutTxt
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents Label36 As System.Windows.Forms.Label
-    Friend WithEvents DopTPO As Fenvinix.InTxt
-    Friend WithEvents OutTxt17 As Fenvinix.OutTxt
+    Friend WithEvents DopTPO As Global.Fenvinix.InTxt
+    Friend WithEvents OutTxt17 As Global.Fenvinix.OutTxt
     Friend WithEvents Label40 As System.Windows.Forms.Label
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents Label42 As System.Windows.Forms.Label
     Friend WithEvents Label41 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt20 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt20 As Global.Fenvinix.OutTxt
     Friend WithEvents Label43 As System.Windows.Forms.Label
-    Friend WithEvents InTxt11 As Fenvinix.InTxt
-    Friend WithEvents InTxt10 As Fenvinix.InTxt
+    Friend WithEvents InTxt11 As Global.Fenvinix.InTxt
+    Friend WithEvents InTxt10 As Global.Fenvinix.InTxt
     Friend WithEvents Label45 As System.Windows.Forms.Label
     Friend WithEvents Label44 As System.Windows.Forms.Label
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents Label46 As System.Windows.Forms.Label
-    Friend WithEvents InTxt13 As Fenvinix.InTxt
-    Friend WithEvents InTxt12 As Fenvinix.InTxt
-    Friend WithEvents OutTxt21 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt19 As Fenvinix.OutTxt
+    Friend WithEvents InTxt13 As Global.Fenvinix.InTxt
+    Friend WithEvents InTxt12 As Global.Fenvinix.InTxt
+    Friend WithEvents OutTxt21 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt19 As Global.Fenvinix.OutTxt
     Friend WithEvents Label47 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt22 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt22 As Global.Fenvinix.OutTxt
     Friend WithEvents Label48 As System.Windows.Forms.Label
     Friend WithEvents Label50 As System.Windows.Forms.Label
     Friend WithEvents Label49 As System.Windows.Forms.Label
     Friend WithEvents TipPomesh As System.Windows.Forms.ComboBox
     Friend WithEvents PritokPloshad As System.Windows.Forms.Label
     Friend WithEvents Label52 As System.Windows.Forms.Label
-    Friend WithEvents KratVO As Fenvinix.InTxt
+    Friend WithEvents KratVO As Global.Fenvinix.InTxt
     Friend WithEvents ChPolPrzd As System.Windows.Forms.CheckBox
     Friend WithEvents ChPolPdvl As System.Windows.Forms.CheckBox
     Friend WithEvents ChOkDv As System.Windows.Forms.CheckBox
@@ -45,13 +45,13 @@ Partial Class FenviNix
     Friend WithEvents ChPritZhilp As System.Windows.Forms.CheckBox
     Friend WithEvents ChPotBezCherd As System.Windows.Forms.CheckBox
     Friend WithEvents ChPotCherd As System.Windows.Forms.CheckBox
-    Friend WithEvents Objiom As Fenvinix.InTxt
+    Friend WithEvents Objiom As Global.Fenvinix.InTxt
     Friend WithEvents PritokKratnost As System.Windows.Forms.Label
-    Friend WithEvents PritVozduha As Fenvinix.OutTxt
+    Friend WithEvents PritVozduha As Global.Fenvinix.OutTxt
     Friend WithEvents Label54 As System.Windows.Forms.Label
     Friend WithEvents Label51 As System.Windows.Forms.Label
     Friend WithEvents TrubaName As System.Windows.Forms.TextBox
-    Friend WithEvents InTxt1 As Fenvinix.InTxt
+    Friend WithEvents InTxt1 As Global.Fenvinix.InTxt
     Friend WithEvents Label27 As System.Windows.Forms.Label
     Friend WithEvents ComboTrub As System.Windows.Forms.ComboBox
     Friend WithEvents Label37 As System.Windows.Forms.Label
@@ -70,8 +70,8 @@ Partial Class FenviNix
     Friend WithEvents Label62 As System.Windows.Forms.Label
     Friend WithEvents Label61 As System.Windows.Forms.Label
     Friend WithEvents Label67 As System.Windows.Forms.Label
-    Friend WithEvents TolVO As Fenvinix.InTxt
-    Friend WithEvents TolNK As Fenvinix.InTxt
-    Friend WithEvents TolTI As Fenvinix.InTxt
-    Friend WithEvents TolNO As Fenvinix.InTxt
+    Friend WithEvents TolVO As Global.Fenvinix.InTxt
+    Friend WithEvents TolNK As Global.Fenvinix.InTxt
+    Friend WithEvents TolTI As Global.Fenvinix.InTxt
+    Friend WithEvents TolNO As Global.Fenvinix.InTxt
 End Class

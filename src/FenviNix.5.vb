@@ -114,6 +114,10 @@ Partial Public Class FenviNix
         If Start = True Then Calculon("gsop")
     End Sub
 
+    Private Sub Oblast_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Oblast.SelectedIndexChanged
+        ' Punkt and Text_PUNKT list the punkts of the chosen region (relation Relation1).
+        DKlimat.DefaultView.RowFilter = "Region = " & Val(Oblast.SelectedValue)
+    End Sub
     Private Sub ComboTrub_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboTrub.SelectedIndexChanged
         If Start = True Then Calculon("podbordot")
     End Sub

@@ -11,11 +11,11 @@ Partial Class FenviNix
     Friend WithEvents KTTIs As System.Windows.Forms.TextBox
     Friend WithEvents KTNOs As System.Windows.Forms.TextBox
     Friend WithEvents ButPodbTI As System.Windows.Forms.Button
-    Friend WithEvents OutTxt23 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt23 As Global.Fenvinix.OutTxt
     Friend WithEvents Label68 As System.Windows.Forms.Label
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents ComboTI As System.Windows.Forms.ComboBox
-    Friend WithEvents OutTxt18 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt18 As Global.Fenvinix.OutTxt
     Friend WithEvents Label59 As System.Windows.Forms.Label
     Friend WithEvents DMaterials As System.Data.DataTable
     Friend WithEvents DataColumn22 As System.Data.DataColumn
@@ -42,9 +42,14 @@ Partial Class FenviNix
     Friend WithEvents K4DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents IndexDataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents DNaznachenie As System.Data.DataTable
+    ''' <summary>
+    ''' The materials of each layer's group (relations KK1..KK4), one view a combo, so that each
+    ''' combo keeps its own position.
+    ''' </summary>
+    Friend ViewKK1, ViewKK2, ViewKK3, ViewKK4 As System.Data.DataView
     Friend WithEvents LabPodbTI As System.Windows.Forms.Label
     Friend WithEvents Label72 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt24 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt24 As Global.Fenvinix.OutTxt
     Friend WithEvents Text_PUNKT As System.Windows.Forms.TextBox
     Friend WithEvents Label73 As System.Windows.Forms.Label
     Friend WithEvents Vodoprovod As System.Windows.Forms.Panel
@@ -68,9 +73,9 @@ Partial Class FenviNix
     Friend WithEvents Label76 As System.Windows.Forms.Label
     Friend WithEvents Label78 As System.Windows.Forms.Label
     Friend WithEvents Label77 As System.Windows.Forms.Label
-    Friend WithEvents OChPVOg As Fenvinix.InTxt
-    Friend WithEvents OChPVO As Fenvinix.InTxt
-    Friend WithEvents KolPotrVO As Fenvinix.InTxt
-    Friend WithEvents InTxt14 As Fenvinix.InTxt
+    Friend WithEvents OChPVOg As Global.Fenvinix.InTxt
+    Friend WithEvents OChPVO As Global.Fenvinix.InTxt
+    Friend WithEvents KolPotrVO As Global.Fenvinix.InTxt
+    Friend WithEvents InTxt14 As Global.Fenvinix.InTxt
     Friend WithEvents Label79 As System.Windows.Forms.Label
 End Class

@@ -1,34 +1,34 @@
 Partial Class FenviNix
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents PloNarSteny As Fenvinix.InTxt
+    Friend WithEvents PloNarSteny As Global.Fenvinix.InTxt
     Friend WithEvents TabVoda As System.Windows.Forms.TabControl
     Friend WithEvents TabRash As System.Windows.Forms.TabPage
     Friend WithEvents TabNagr As System.Windows.Forms.TabPage
     Friend WithEvents TabTrub As System.Windows.Forms.TabPage
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents Label80 As System.Windows.Forms.Label
-    Friend WithEvents InTxt18 As Fenvinix.InTxt
-    Friend WithEvents InTxt17 As Fenvinix.InTxt
+    Friend WithEvents InTxt18 As Global.Fenvinix.InTxt
+    Friend WithEvents InTxt17 As Global.Fenvinix.InTxt
     Friend WithEvents Label84 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt28 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt27 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt30 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt29 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt26 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt28 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt27 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt30 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt29 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt26 As Global.Fenvinix.OutTxt
     Friend WithEvents Label87 As System.Windows.Forms.Label
     Friend WithEvents Label90 As System.Windows.Forms.Label
     Friend WithEvents Label89 As System.Windows.Forms.Label
     Friend WithEvents Label88 As System.Windows.Forms.Label
     Friend WithEvents Label86 As System.Windows.Forms.Label
     Friend WithEvents Label85 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt36 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt33 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt35 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt32 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt37 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt34 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt31 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt36 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt33 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt35 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt32 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt37 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt34 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt31 As Global.Fenvinix.OutTxt
     Friend WithEvents Label91 As System.Windows.Forms.Label
     Friend WithEvents Label93 As System.Windows.Forms.Label
     Friend WithEvents Label94 As System.Windows.Forms.Label
@@ -39,19 +39,19 @@ Partial Class FenviNix
     Friend WithEvents Label99 As System.Windows.Forms.Label
     Friend WithEvents Label100 As System.Windows.Forms.Label
     Friend WithEvents Label101 As System.Windows.Forms.Label
-    Friend WithEvents TN_GVS_SR As Fenvinix.OutTxt
-    Friend WithEvents TN_GVS_MAX As Fenvinix.OutTxt
+    Friend WithEvents TN_GVS_SR As Global.Fenvinix.OutTxt
+    Friend WithEvents TN_GVS_MAX As Global.Fenvinix.OutTxt
     Friend WithEvents Label102 As System.Windows.Forms.Label
-    Friend WithEvents TN_GVS As Fenvinix.InTxt
+    Friend WithEvents TN_GVS As Global.Fenvinix.InTxt
     Friend WithEvents Label103 As System.Windows.Forms.Label
-    Friend WithEvents W_BOILER As Fenvinix.OutTxt
+    Friend WithEvents W_BOILER As Global.Fenvinix.OutTxt
     Friend WithEvents RadioProtok As System.Windows.Forms.RadioButton
     Friend WithEvents RadioBoiler As System.Windows.Forms.RadioButton
     Friend WithEvents Label104 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt39 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt39 As Global.Fenvinix.OutTxt
     Friend WithEvents TrubaVodaName As System.Windows.Forms.TextBox
-    Friend WithEvents InTxt20 As Fenvinix.InTxt
-    Friend WithEvents InTxt16 As Fenvinix.InTxt
+    Friend WithEvents InTxt20 As Global.Fenvinix.InTxt
+    Friend WithEvents InTxt16 As Global.Fenvinix.InTxt
     Friend WithEvents Label107 As System.Windows.Forms.Label
     Friend WithEvents Label105 As System.Windows.Forms.Label
     Friend WithEvents ComboTrubVoda As System.Windows.Forms.ComboBox
@@ -62,7 +62,7 @@ Partial Class FenviNix
     Friend WithEvents TextPotreb As System.Windows.Forms.TextBox
     Friend WithEvents RadioObsh As System.Windows.Forms.RadioButton
     Friend WithEvents Label110 As System.Windows.Forms.Label
-    Friend WithEvents InTxt21 As Fenvinix.InTxt
+    Friend WithEvents InTxt21 As Global.Fenvinix.InTxt
     Friend WithEvents Label81 As System.Windows.Forms.Label
     Friend WithEvents ComboKMSVoda As System.Windows.Forms.ComboBox
     Friend WithEvents Gazosnabjenie As System.Windows.Forms.Panel
@@ -72,6 +72,6 @@ Partial Class FenviNix
     Friend WithEvents CheckGVS As System.Windows.Forms.CheckBox
     Friend WithEvents Label106 As System.Windows.Forms.Label
     Friend WithEvents Label111 As System.Windows.Forms.Label
-    Friend WithEvents OutTxt38 As Fenvinix.OutTxt
-    Friend WithEvents OutTxt25 As Fenvinix.OutTxt
+    Friend WithEvents OutTxt38 As Global.Fenvinix.OutTxt
+    Friend WithEvents OutTxt25 As Global.Fenvinix.OutTxt
 End Class

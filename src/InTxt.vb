@@ -143,7 +143,7 @@ Public Class InTxt
         If t = Nothing Then Exit Sub
         If (t.Contains("[")) And (t.Contains("]")) Then
             t = Mid(t, t.LastIndexOf("[") + 2, t.LastIndexOf("]") - t.LastIndexOf("[") - 1)
-            Fenvinix.Calc.Calculon(t)
+            Global.Fenvinix.Calc.Calculon(t)
         End If
 
     End Sub
