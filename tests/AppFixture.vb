@@ -1,0 +1,83 @@
+''' <summary>
+''' Starts the program as its start command does: the stand-in server on this machine, the
+''' program's own entry point on a thread of its own, answering "No" to the update offer. The
+''' tests then work on the main form through its thread.
+''' </summary>
+Public Class AppFixture
+    Implements IDisposable
+
+    Public Form As FenviNix
+    Public ReadOnly Dialogs As New List(Of String)
+    Private ReadOnly stub As Process
+
+    Public Sub New()
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim free As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        free.Start()
+        Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
+        free.Stop()
+        stub = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(dir, "FilesStub.exe") & """ " & port) With {.UseShellExecute = False})
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port & "/")
+        Thread.Sleep(1500)
+        Dim program As New Thread(Sub() GetType(FenviNix).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        program.SetApartmentState(ApartmentState.STA)
+        program.IsBackground = True
+        program.Start()
+        Dim until As Date = Now.AddSeconds(90)
+        Do
+            Thread.Sleep(200)
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If TypeOf f Is FenviNix Then
+                    Form = f
+                ElseIf f.Visible AndAlso f.Modal Then
+                    ' A message box: its caption and text, then "No".
+                    Dim text As String = String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                        Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f))))
+                    f.Invoke(Sub() f.DialogResult = DialogResult.No)
+                    Dialogs.Add(f.Text & ": " & text)
+                End If
+            Next
+        Loop Until (Form IsNot Nothing AndAlso Ui(Function() Form.Start)) OrElse Now > until
+        Assert.True(Form IsNot Nothing AndAlso Ui(Function() Form.Start), "the program did not start")
+    End Sub
+
+    Public Function Ui(Of T)(ByVal work As Func(Of T)) As T
+        Return Form.Invoke(work)
+    End Function
+
+    Public Sub Ui(ByVal work As Action)
+        Form.Invoke(work)
+    End Sub
+
+    ''' <summary>Types a value into an input box and leaves it, as a user does.</summary>
+    Public Shared Sub Vvod(ByVal box As InTxt, ByVal text As String)
+        box.PreValue = box.Value
+        box.Znachenie.Text = text
+        GetType(InTxt).GetMethod("Znachenie_Leave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {box.Znachenie, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The number in a cell of a sheet.</summary>
+    Public Shared Function Cell(ByVal sheet As Control, ByVal name As String) As Double
+        Return Calc.get_Excel(name, sheet.Controls)
+    End Function
+
+    ''' <summary>Waits for a condition checked on the program's thread.</summary>
+    Public Function Wait(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim until As Date = Now.AddSeconds(30)
+        Do Until Ui(condition)
+            If Now > until Then Return False
+            Thread.Sleep(100)
+        Loop
+        Return True
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        stub.Kill()
+    End Sub
+
+End Class
+
+<CollectionDefinition("App")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class
