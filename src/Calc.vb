@@ -167,7 +167,7 @@ Public Module Calc
     ''' <summary>The chosen punkt's climate, the degree-days and the required resistances.</summary>
     Private Sub Gsop(ByVal f As FenviNix)
         Dim pa As Control.ControlCollection = f.Parame.Controls
-        Dim r As DataRowView = f.Punkt.SelectedItem
+        Dim r As DataRowView = f.BindingContext(f.DKlimat).Current
         Dim tv As Double = G("A1", f.Obshie.Controls)
         Dim tn As Double = r("tn")
         P("A1", pa, r("pr"))

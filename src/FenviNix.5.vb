@@ -115,7 +115,9 @@ Partial Public Class FenviNix
     End Sub
 
     Private Sub Oblast_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Oblast.SelectedIndexChanged
-        ' Punkt and Text_PUNKT list the punkts of the chosen region (relation Relation1).
+        ' Punkt and Text_PUNKT list the punkts of the chosen region (relation Relation1), from the
+        ' first, which every region has.
+        BindingContext(DKlimat).Position = 0
         DKlimat.DefaultView.RowFilter = "Region = " & Val(Oblast.SelectedValue)
     End Sub
     Private Sub ComboTrub_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboTrub.SelectedIndexChanged

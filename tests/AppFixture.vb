@@ -8,6 +8,8 @@ Public Class AppFixture
 
     Public Form As FenviNix
     Public ReadOnly Dialogs As New List(Of String)
+    ' What the form showed once its Shown setup had run, before any test.
+    Public ReadOnly AtStart As New Dictionary(Of String, Object)
     Private ReadOnly stub As Process
 
     Public Sub New()
@@ -39,6 +41,18 @@ Public Class AppFixture
             Next
         Loop Until (Form IsNot Nothing AndAlso Ui(Function() Form.Start)) OrElse Now > until
         Assert.True(Form IsNot Nothing AndAlso Ui(Function() Form.Start), "the program did not start")
+        Ui(Sub()
+               For Each c As Control In Form.Controls
+                   If c.Visible And TypeOf c Is Panel Then AtStart("panel " & c.Name) = True
+               Next
+               For Each c As Control In {Form.Oblast, Form.Punkt, Form.Text_PUNKT, Form.ComboTIs, Form.ComboNKs, Form.KTNKs, Form.ComboTI, Form.W_Button2, Form.TrubaVodaName}
+                   AtStart(c.Name) = c.Text
+               Next
+               AtStart("Parame A2") = Cell(Form.Parame, "A2")
+               AtStart("Otoplen B3") = Cell(Form.Otoplen, "B3")
+               AtStart("Teploizol D1") = Cell(Form.Teploizol, "D1")
+               AtStart("Gazosnabjenie C2") = Cell(Form.Gazosnabjenie, "C2")
+           End Sub)
     End Sub
 
     Public Function Ui(Of T)(ByVal work As Func(Of T)) As T
