@@ -194,10 +194,11 @@ Public Module Calc
         Next
         ' Supply air: W per m³/h of outdoor air heated to the inside temperature.
         P("D1", pa, 0.28 * 1.005 * 353 / (273 + tn) * (tv - tn))
-        ' The wall's heat flow last: its cell recomputes the heating sheet.
-        For k As Integer = 4 To 1 Step -1
+        For k As Integer = 1 To 4
             P("C" & k, pa, (tv - tn) / G("B" & k, pa))
         Next
+        ' The heating sheet follows the ticked elements even where the heat flows stay as they were.
+        Calculon("tpsten")
         Calculon("pteploizol")
     End Sub
 
