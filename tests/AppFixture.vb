@@ -86,6 +86,7 @@ Public Class AppFixture
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Ui(Sub() Form.Close())
         stub.Kill()
     End Sub
 
