@@ -49,6 +49,8 @@ Partial Public Class FenviNix
         ViewKK2.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K2")
         ViewKK3.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K3")
         ViewKK4.RowFilter = "Nazn = " & DNaznachenie.Rows(0)("K4")
+        ' Mono leaves this list unselected after the data is read; its first row is the one bound.
+        ComboVodZdan.SelectedIndex = 0
         ChStena.Checked = True
         ChOkDv.Checked = True
         ChPolPdvl.Checked = True
