@@ -126,7 +126,6 @@ Public Module Calc
                 ' The insulation thickness, in whole millimetres, that brings the assembly to Rreq.
                 Dim mm As Double = Math.Ceiling((rreq - Soprotivlenie(ti, 0)) * G("B2", ti) * 1000 - 0.000001)
                 P("C2", ti, Math.Min(1000, Math.Max(5, mm)))
-                Calculon("rteploizol")
             Case "ravoda"
                 Ravoda(f)
             Case "rboiler"

@@ -63,6 +63,16 @@ Public Class AppFixture
         Form.Invoke(work)
     End Sub
 
+    ''' <summary>Moscow, 18 °C inside, a residential building.</summary>
+    Public Sub Moskva()
+        Ui(Sub()
+               Form.Oblast.SelectedIndex = 37
+               Form.Punkt.SelectedIndex = 2
+               Form.TipPomesh.SelectedIndex = 0
+               Vvod(Form.VnutrTemp, "18")
+           End Sub)
+    End Sub
+
     ''' <summary>Types a value into an input box and leaves it, as a user does.</summary>
     Public Shared Sub Vvod(ByVal box As InTxt, ByVal text As String)
         box.PreValue = box.Value

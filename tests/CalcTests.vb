@@ -1,4 +1,3 @@
-Imports Fenvinix.Tests.AppFixture
 
 ' Hand-checked results for Moscow (tн −28 °C, 214 days at −3,1 °C), 18 °C inside, a residential
 ' building: degree-days (18 + 3,1)·214 = 4515,4.
@@ -8,12 +7,9 @@ Public Class CalcTests
 
     Public Sub New(ByVal app As AppFixture)
         Me.app = app
+        app.Moskva()
         app.Ui(Sub()
                    Dim f As FenviNix = app.Form
-                   f.Oblast.SelectedIndex = 37
-                   f.Punkt.SelectedIndex = 2
-                   f.TipPomesh.SelectedIndex = 0
-                   Vvod(f.VnutrTemp, "18")
                    Vvod(f.DlinNarSteny, "20")
                    Vvod(f.Visota, "3")
                    Vvod(f.PloshOkon, "10")

@@ -1,4 +1,3 @@
-Imports Fenvinix.Tests.AppFixture
 
 ' Insulation, water and gas sheets, for Moscow and a residential building (see CalcTests).
 <Collection("App")>
@@ -7,13 +6,7 @@ Public Class SheetTests
 
     Public Sub New(ByVal app As AppFixture)
         Me.app = app
-        app.Ui(Sub()
-                   Dim f As FenviNix = app.Form
-                   f.Oblast.SelectedIndex = 37
-                   f.Punkt.SelectedIndex = 2
-                   f.TipPomesh.SelectedIndex = 0
-                   Vvod(f.VnutrTemp, "18")
-               End Sub)
+        app.Moskva()
     End Sub
 
     <Fact>
