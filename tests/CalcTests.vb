@@ -1,4 +1,3 @@
-
 ' Hand-checked results for Moscow (tн −28 °C, 214 days at −3,1 °C), 18 °C inside, a residential
 ' building: degree-days (18 + 3,1)·214 = 4515,4.
 <Collection("App")>

@@ -1,4 +1,3 @@
-
 ' Insulation, water and gas sheets, for Moscow and a residential building (see CalcTests).
 <Collection("App")>
 Public Class SheetTests
