@@ -193,7 +193,9 @@ Public Module Calc
         Next
         ' Supply air: W per m³/h of outdoor air heated to the inside temperature.
         P("D1", pa, 0.28 * 1.005 * 353 / (273 + tn) * (tv - tn))
-        For k As Integer = 1 To 4
+        ' The wall's heat flow last: its cell recomputes the heating sheet, which then reads the
+        ' new flows of the other elements.
+        For k As Integer = 4 To 1 Step -1
             P("C" & k, pa, (tv - tn) / G("B" & k, pa))
         Next
         ' The heating sheet follows the ticked elements even where the heat flows stay as they were.

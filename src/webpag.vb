@@ -6,8 +6,8 @@
 Public Class webpag
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents Soobsh As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter}
-    Friend WithEvents Brauzer As New WebBrowser With {.Dock = DockStyle.Fill, .Visible = False}
+    Friend Soobsh As New Label With {.Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter}
+    Friend Brauzer As New WebBrowser With {.Dock = DockStyle.Fill, .Visible = False}
     Private zagruzka As System.Net.WebClient
     Private adres As String
     Private failText As String
