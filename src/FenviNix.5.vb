@@ -247,6 +247,8 @@ Partial Public Class FenviNix
         OChPVO.defolt()
         OChPVOg.defolt()
         TN_GVS.defolt()
+        InTxt20.defolt()
+        InTxt16.defolt()
         DopTepNagr.defolt()
         MoshKotla.defolt()
         KolKotlov.defolt()

@@ -62,7 +62,7 @@ Public Class SheetTests
                    Assert.Equal(55.332, Cell(tn, "A1"))
                    Assert.Equal(0, Cell(tn, "A4"))
                    f.RadioBoiler.Checked = True
-                   ' The pipe page shows its defaults once opened: 1 m long, local losses 0,3.
+                   ' The pipe page's defaults: 1 m long, local losses 0,3.
                    f.W_Button5.PerformClick()
                    f.TabVoda.SelectedTab = f.TabTrub
                    f.ComboTrubVoda.SelectedIndex = 0

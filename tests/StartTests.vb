@@ -21,7 +21,7 @@ Public Class StartTests
         ' The first results reach every sheet.
         Assert.Equal(-28.0, s("Parame A2"))
         Assert.True(s("Otoplen B3") > 0 And s("Teploizol D1") > 0 And s("Gazosnabjenie C2") > 0)
-        Assert.NotEqual("", s("TrubaVodaName"))
+        Assert.Equal("PP-R 25x4,2", s("TrubaVodaName"))
     End Sub
 
     <Fact>
