@@ -54,11 +54,7 @@ Public Module Calc
     Private Sub P(ByVal cell As String, ByVal list As Control.ControlCollection, ByVal value As Double)
         Dim box As TextBox = Yacheika(cell, list)
         box.Text = Math.Round(value, 3).ToString("0.###")
-        Dim owner As Control = box.Parent
-        If TypeOf owner Is InTxt Then
-            Dim t As String = owner.Tag
-            If t.Contains("[") Then Calculon(Mid(t, t.LastIndexOf("[") + 2, t.LastIndexOf("]") - t.LastIndexOf("[") - 1))
-        End If
+        If TypeOf box.Parent Is InTxt Then CType(box.Parent, InTxt).Calc()
     End Sub
 
     Public Sub Calculon(ByVal key As String)

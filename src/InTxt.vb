@@ -137,7 +137,7 @@ Public Class InTxt
         If PreValue <> Value Then Calc()
     End Sub
 
-    Private Sub Calc() 'Пересчет зависимых полей
+    Friend Sub Calc() 'Пересчет зависимых полей
         Dim t As String
         t = Me.Tag
         If t = Nothing Then Exit Sub
