@@ -18,7 +18,8 @@ Public Class AppFixture
         free.Start()
         Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
         free.Stop()
-        stub = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(dir, "FilesStub.exe") & """ " & port) With {.UseShellExecute = False})
+        ' Its output is not the runner's, so a stand-in left running can't hold the test log open.
+        stub = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(dir, "FilesStub.exe") & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port & "/")
         Thread.Sleep(1500)
         Dim program As New Thread(Sub() GetType(FenviNix).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
@@ -28,19 +29,29 @@ Public Class AppFixture
         Dim until As Date = Now.AddSeconds(90)
         Do
             Thread.Sleep(200)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If TypeOf f Is FenviNix Then
-                    Form = f
-                ElseIf f.Visible AndAlso f.Modal Then
-                    ' A message box: its caption and text, then "No".
-                    Dim text As String = String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                        Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f))))
-                    f.Invoke(Sub() f.DialogResult = DialogResult.No)
-                    Dialogs.Add(f.Text & ": " & text)
-                End If
-            Next
-        Loop Until (Form IsNot Nothing AndAlso Ui(Function() Form.Start)) OrElse Now > until
-        Assert.True(Form IsNot Nothing AndAlso Ui(Function() Form.Start), "the program did not start")
+            If Form Is Nothing Then
+                SyncLock Application.OpenForms
+                    Form = Application.OpenForms.OfType(Of FenviNix).FirstOrDefault()
+                End SyncLock
+            ElseIf Ui(Function() Form.Start) Then
+                Exit Do
+            Else
+                ' A message box, looked for and answered "No" on the program's thread, where it closes.
+                Ui(Sub()
+                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                           If f.Visible And f.Modal And f.DialogResult = DialogResult.None Then
+                               Dialogs.Add(f.Text & ": " & String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                                   Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
+                               f.DialogResult = DialogResult.No
+                           End If
+                       Next
+                   End Sub)
+            End If
+        Loop Until Now > until
+        If Form Is Nothing OrElse Not Ui(Function() Form.Start) Then
+            stub.Kill()
+            Assert.True(False, "the program did not start")
+        End If
         Ui(Sub()
                For Each c As Control In Form.Controls
                    If c.Visible And TypeOf c Is Panel Then AtStart("panel " & c.Name) = True
