@@ -175,7 +175,7 @@ Partial Public Class FenviNix
 
     Private Sub Upgrade()
         Try
-            Dim A2 As String = wc.DownloadString("http://files.example/smecalc/version.txt")
+            Dim A2 As String = wc.DownloadString("https://files.example/smecalc/version.txt")
             Dim Ver2 As Integer = CInt(Mid(A2, A2.IndexOf("<") + 2, A2.IndexOf(">") - A2.IndexOf("<") - 1))
             If Ver2 > ver Then
                 Dim result As MsgBoxResult = MsgBox("Обнаружено обновление программы № " & CStr(Ver2) & vbCrLf & vbCrLf & " Загрузить?", MsgBoxStyle.YesNo, "Загрузка обновления")
@@ -191,7 +191,7 @@ Partial Public Class FenviNix
                         Clocker1.Visible = True
                         Clocker1.starting()
                         Refresh()
-                        wc.DownloadFile(sPath, SaveFileDialog.FileName)
+                        wc.DownloadFile(Replace(sPath, "http://", "https://", 1, 1, CompareMethod.Text), SaveFileDialog.FileName)
                         Clocker1.Visible = False
                         Clocker1.stoping()
                         MsgBox("Для установки обновленной версии программы:" & vbCrLf & "Запустите загруженный файл.", MsgBoxStyle.Information, "Загрузка обновления завершена")

@@ -10,6 +10,8 @@ Public Class AppFixture
     Public ReadOnly Dialogs As New List(Of String)
     ' What the form showed once its Shown setup had run, before any test.
     Public ReadOnly AtStart As New Dictionary(Of String, Object)
+    ' What the stand-in server answered, by scheme: "https files.example/smecalc/version.txt".
+    Public ReadOnly Served As New List(Of String)
     Private ReadOnly stub As Process
 
     Public Sub New()
@@ -19,7 +21,13 @@ Public Class AppFixture
         Dim port As Integer = CType(free.LocalEndpoint, Net.IPEndPoint).Port
         free.Stop()
         ' Its output is not the runner's, so a stand-in left running can't hold the test log open.
-        stub = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(dir, "FilesStub.exe") & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        stub = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(dir, "FilesStub.exe") & """ " & port & " """ & IO.Path.Combine(dir, "files.example.pfx") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        AddHandler stub.OutputDataReceived, Sub(s, e)
+                                                SyncLock Served
+                                                    Served.Add(e.Data)
+                                                End SyncLock
+                                            End Sub
+        stub.BeginOutputReadLine()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & port & "/")
         Thread.Sleep(1500)
         Dim program As New Thread(Sub() GetType(FenviNix).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))

@@ -25,6 +25,43 @@ Public Class NewsTests
         ' The update check at start offered version 3, and was told no.
         Assert.Contains("Обнаружено обновление программы № 3", app.Dialogs(0))
         Assert.Contains("отменена", app.Dialogs(1))
+        ' Asked again and told yes, it saves the installer where the user names it; both files
+        ' come over TLS.
+        Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "fenvinix-setup.exe")
+        IO.File.Delete(saved)
+        app.Form.BeginInvoke(Sub() GetType(FenviNix).GetMethod("Upgrade", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(app.Form, Nothing))
+        Dim done As Boolean = False
+        Dim until As Date = Now.AddSeconds(30)
+        Do Until done Or Now > until
+            Thread.Sleep(200)
+            app.Ui(Sub()
+                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                           If Not (f.Visible And f.Modal And f.DialogResult = DialogResult.None) Then
+                           ElseIf f.Text = "Сохранить установочный файл" Then
+                               Dim boxes As List(Of Control) = Inside(f)
+                               boxes.OfType(Of ComboBox).First(Function(c) c.Text = "smecalc_setup.exe").Text = saved
+                               boxes.OfType(Of Button).First(Function(c) c.Text = "Save").PerformClick()
+                           Else
+                               done = f.Text = "Загрузка обновления завершена"
+                               f.DialogResult = DialogResult.Yes
+                           End If
+                       Next
+                   End Sub)
+        Loop
+        Assert.True(done And IO.File.Exists(saved))
+        SyncLock app.Served
+            Assert.Contains("https files.example/smecalc/version.txt", app.Served)
+            Assert.Contains("https files.example/smecalc/smecalc_setup.exe", app.Served)
+        End SyncLock
     End Sub
+
+    Private Shared Function Inside(ByVal parent As Control) As List(Of Control)
+        Dim all As New List(Of Control)
+        For Each c As Control In parent.Controls
+            all.Add(c)
+            all.AddRange(Inside(c))
+        Next
+        Return all
+    End Function
 
 End Class
