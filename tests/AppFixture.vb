@@ -44,16 +44,12 @@ Public Class AppFixture
             ElseIf Ui(Function() Form.Start) Then
                 Exit Do
             Else
-                ' A message box, looked for and answered "No" on the program's thread, where it closes.
-                Ui(Sub()
-                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                           If f.Visible And f.Modal And f.DialogResult = DialogResult.None Then
-                               Dialogs.Add(f.Text & ": " & String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
-                                   Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
-                               f.DialogResult = DialogResult.No
-                           End If
-                       Next
-                   End Sub)
+                ' A message box: its caption and text, then "No".
+                Answer(Sub(f)
+                           Dialogs.Add(f.Text & ": " & String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                               Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) CStr(x.GetValue(f)))))
+                           f.DialogResult = DialogResult.No
+                       End Sub)
             End If
         Loop Until Now > until
         If Form Is Nothing OrElse Not Ui(Function() Form.Start) Then
@@ -80,6 +76,17 @@ Public Class AppFixture
 
     Public Sub Ui(ByVal work As Action)
         Form.Invoke(work)
+    End Sub
+
+    ''' <summary>
+    ''' Hands each open dialog not yet answered to reply, on the program's thread, where it closes.
+    ''' </summary>
+    Public Sub Answer(ByVal reply As Action(Of Form))
+        Ui(Sub()
+               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                   If f.Visible And f.Modal And f.DialogResult = DialogResult.None Then reply(f)
+               Next
+           End Sub)
     End Sub
 
     ''' <summary>Moscow, 18 °C inside, a residential building.</summary>

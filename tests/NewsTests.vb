@@ -34,10 +34,8 @@ Public Class NewsTests
         Dim until As Date = Now.AddSeconds(30)
         Do Until done Or Now > until
             Thread.Sleep(200)
-            app.Ui(Sub()
-                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                           If Not (f.Visible And f.Modal And f.DialogResult = DialogResult.None) Then
-                           ElseIf f.Text = "Сохранить установочный файл" Then
+            app.Answer(Sub(f)
+                           If f.Text = "Сохранить установочный файл" Then
                                Dim boxes As List(Of Control) = Inside(f)
                                boxes.OfType(Of ComboBox).First(Function(c) c.Text = "smecalc_setup.exe").Text = saved
                                boxes.OfType(Of Button).First(Function(c) c.Text = "Save").PerformClick()
@@ -45,8 +43,7 @@ Public Class NewsTests
                                done = f.Text = "Загрузка обновления завершена"
                                f.DialogResult = DialogResult.Yes
                            End If
-                       Next
-                   End Sub)
+                       End Sub)
         Loop
         Assert.True(done And IO.File.Exists(saved))
         SyncLock app.Served
