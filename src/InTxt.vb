@@ -55,8 +55,8 @@ Public Class InTxt
     End Sub
 
     Private Sub TextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Znachenie.KeyPress 'Input Filter
-        ' Backspace (8) and Enter (13) always pass. An empty filter accepts every key.
-        If filt.Contains(e.KeyChar.ToString) Or (AscW(e.KeyChar) = 8) Or (AscW(e.KeyChar) = 13) Or (filt = "") Then
+        ' Backspace and Enter always pass. An empty filter accepts every key.
+        If filt.Contains(e.KeyChar.ToString) Or (e.KeyChar = ControlChars.Back) Or (e.KeyChar = ControlChars.Cr) Or (filt = "") Then
             e.Handled = False
         Else
             e.Handled = True
