@@ -178,7 +178,7 @@ Partial Public Class FenviNix
             Dim A2 As String = wc.DownloadString("https://files.example/smecalc/version.txt")
             Dim Ver2 As Integer = CInt(Mid(A2, A2.IndexOf("<") + 2, A2.IndexOf(">") - A2.IndexOf("<") - 1))
             If Ver2 > ver Then
-                Dim result As MsgBoxResult = MsgBox("Обнаружено обновление программы № " & CStr(Ver2) & vbCrLf & vbCrLf & " Загрузить?", MsgBoxStyle.YesNo, "Загрузка обновления")
+                Dim result As MsgBoxResult = MsgBox("Обнаружено обновление программы № " & Ver2 & vbCrLf & vbCrLf & " Загрузить?", MsgBoxStyle.YesNo, "Загрузка обновления")
                 If result = MsgBoxResult.Yes Then
                     Dim sPath As String
                     Dim sName As String

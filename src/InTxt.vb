@@ -99,8 +99,7 @@ Public Class InTxt
     ''' for the Leave comparison.
     ''' </summary>
     Private Sub Znachenie_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Znachenie.Enter, Znachenie.MouseEnter
-        Dim f As Form = Form.ActiveForm
-        If f Is Nothing Then
+        If Form.ActiveForm Is Nothing Then
             Znachenie.Cursor = Cursors.Hand
         Else
             Znachenie.Cursor = Cursors.IBeam
