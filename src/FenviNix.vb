@@ -1,7 +1,3 @@
-Imports System.Windows.Forms.MenuItem
-
-Imports System.Data.SqlClient
-
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FenviNix
     Inherits System.Windows.Forms.Form
